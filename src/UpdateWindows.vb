@@ -41,18 +41,6 @@ Public Class UpdateWindows
 		Close()
 	End Sub
 
-	Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
-		Dim clank As HttpWebRequest = HttpWebRequest.Create("https://updates.example/DLLink.txt?dl=1")
-		Dim scank As HttpWebResponse = clank.GetResponse
-		Dim stank As StreamReader = New StreamReader(scank.GetResponseStream())
-		Dim tank As String = stank.ReadToEnd
-		Dim link As Uri = Nothing
-		If Uri.TryCreate(tank.Trim(), UriKind.Absolute, link) AndAlso (link.Scheme = Uri.UriSchemeHttp OrElse link.Scheme = Uri.UriSchemeHttps) Then
-			System.Diagnostics.Process.Start(link.AbsoluteUri)
-		End If
-		Close()
-	End Sub
-
 	Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles UpdateSymbol.Click
 
 	End Sub
