@@ -4,7 +4,7 @@ Imports System.Net
 Public Class Download_Update
 
 	Private Sub Download_Update_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-		Dim clank As HttpWebRequest = HttpWebRequest.Create("https://updates.example/DLLink.txt?dl=1")
+		Dim clank As HttpWebRequest = HttpWebRequest.Create(My.Settings.UpdateServer & "/DLLink.txt?dl=1")
 		Dim scank As HttpWebResponse = clank.GetResponse
 		Dim stank As StreamReader = New StreamReader(scank.GetResponseStream())
 		Dim tank As String = stank.ReadToEnd

@@ -5,7 +5,7 @@ Public Class UpdateWindows
 
 	Sub CheckForUpdates()
 		Try
-			Dim textRequest As HttpWebRequest = HttpWebRequest.Create("https://updates.example/Version.txt?dl=1")
+			Dim textRequest As HttpWebRequest = HttpWebRequest.Create(My.Settings.UpdateServer & "/Version.txt?dl=1")
 			Dim textResponse As HttpWebResponse = textRequest.GetResponse
 			Dim textReader As StreamReader = New StreamReader(textResponse.GetResponseStream())
 			Dim text As String = textReader.ReadToEnd

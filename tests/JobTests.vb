@@ -29,13 +29,15 @@ Public Class JobTests
                 Dim main = My.Forms.Main
                 main.Show()
                 Assert.Equal(Not My.Computer.Network.IsAvailable, main.noConnect.Visible)
-                Dim messages = Ui.Answer(Sub() main.Button1.PerformClick())
-                Assert.Equal({"Please check your connection and try again."}, messages)
+                Using Ui.Serve("Version.txt", "9.9.9")
+                    main.Button1.PerformClick()
+                End Using
                 main.Button2.PerformClick()
                 main.Button3.PerformClick()
                 main.Button4.PerformClick()
                 main.Button5.PerformClick()
                 Assert.True(main.Visible)
+                Assert.True(My.Forms.UpdateWindows.Visible)
                 Assert.True(My.Forms.UploadToStore.Visible)
                 Assert.True(My.Forms.thememakermain.Visible)
                 Assert.Equal("Type Of Theme", My.Forms.WBThemeSelect.Text)

@@ -56,4 +56,33 @@ Module Ui
         End Using
         Return texts
     End Function
+
+    ''' <summary>
+    ''' Points the program's UpdateServer at a server on 127.0.0.1 that answers the file's path with
+    ''' the text and any other path with 404. Stopping it leaves the address with nothing behind it.
+    ''' </summary>
+    Function Serve(file As String, text As String) As Net.HttpListener
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim address = "http://127.0.0.1:" & CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim server As New Net.HttpListener
+        server.Prefixes.Add(address & "/")
+        server.Start()
+        My.Settings("UpdateServer") = address
+        Threading.Tasks.Task.Run(
+            Sub()
+                Do
+                    Dim context = server.GetContext()
+                    If context.Request.Url.AbsolutePath = "/" & file Then
+                        Dim body = Global.System.Text.Encoding.UTF8.GetBytes(text)
+                        context.Response.OutputStream.Write(body, 0, body.Length)
+                    Else
+                        context.Response.StatusCode = 404
+                    End If
+                    context.Response.Close()
+                Loop
+            End Sub)
+        Return server
+    End Function
 End Module
