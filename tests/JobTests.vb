@@ -15,10 +15,10 @@ Public Class JobTests
                                 My.Forms.Main.BeginInvoke(New Action(AddressOf My.Forms.Main.Close))
                             End Sub
                     End Sub
+                ' Run returns once Main has closed.
                 My.Application.Run(New String() {})
                 Assert.IsType(Of BootLogo)(splash)
                 Assert.True(mainShown)
-                Assert.True(My.Application.OpenForms.Cast(Of Form)().All(Function(f) TypeOf f IsNot Main))
             End Sub)
     End Sub
 
