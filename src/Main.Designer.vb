@@ -78,12 +78,12 @@ Partial Class Main
         'noConnect
         '
         Me.noConnect.ForeColor = System.Drawing.Color.Red
-        Me.noConnect.Visible = False
         Me.noConnect.Location = New System.Drawing.Point(15, 163)
         Me.noConnect.Name = "noConnect"
         Me.noConnect.Size = New System.Drawing.Size(170, 23)
         Me.noConnect.TabIndex = 5
         Me.noConnect.Text = "No connection"
+        Me.noConnect.Visible = False
         '
         'Main
         '
@@ -98,8 +98,8 @@ Partial Class Main
         Me.Controls.Add(Me.Button1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Name = "Main"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Theme Maker"
         Me.ResumeLayout(False)
         Me.PerformLayout()
