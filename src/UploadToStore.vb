@@ -20,8 +20,6 @@ Public Class UploadToStore
             SubmitBrowser.Document.GetElementById("widgetu123_input").SetAttribute("value", Description.Text)
             SubmitBrowser.Document.GetElementById("widgetu80_input").SetAttribute("value", Author.Text)
             SubmitBrowser.Document.GetElementById("u133-17").InvokeMember("click")
-            SubmitBrowser.Document.GetElementById("u133-17").InvokeMember("click")
-            SubmitBrowser.Document.GetElementById("u133-17").InvokeMember("click")
             Timer1.Enabled = True
             ' Done covers the whole client area, so it hides the form fields.
             Done.Show()
