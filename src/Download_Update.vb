@@ -8,6 +8,7 @@ Public Class Download_Update
 		Dim scank As HttpWebResponse = clank.GetResponse
 		Dim stank As StreamReader = New StreamReader(scank.GetResponseStream())
 		Dim tank As String = stank.ReadToEnd
+		stank.Close()
 		Dim link As Uri = Nothing
 		If Uri.TryCreate(tank.Trim(), UriKind.Absolute, link) AndAlso (link.Scheme = Uri.UriSchemeHttp OrElse link.Scheme = Uri.UriSchemeHttps) Then
 			System.Diagnostics.Process.Start(link.AbsoluteUri)

@@ -9,12 +9,12 @@ Public Class UpdateWindows
 			Dim textResponse As HttpWebResponse = textRequest.GetResponse
 			Dim textReader As StreamReader = New StreamReader(textResponse.GetResponseStream())
 			Dim text As String = textReader.ReadToEnd
+			textReader.Close()
 			Dim apend As String = Application.ProductVersion
 			' The raw server text is saved before the comparison, even when no update is offered.
 			My.Settings.newVersion = text
-			' Any place the running version appears inside the fetched text counts as current, so
-			' trailing whitespace or extra lines still match.
-			If text.Contains(apend) Then
+			' Only the running version itself, less surrounding whitespace, counts as current.
+			If text.Trim() = apend Then
 				MsgBox("You are up-to-date!")
 				Main.Show()
 				Close()
