@@ -10,16 +10,16 @@ Public Class UpdateWindows
 			Dim textReader As StreamReader = New StreamReader(textResponse.GetResponseStream())
 			Dim text As String = textReader.ReadToEnd
 			textReader.Close()
-			Dim apend As String = Application.ProductVersion
+			Dim runningVersion As String = Application.ProductVersion
 			' The raw server text is saved before the comparison, even when no update is offered.
 			My.Settings.newVersion = text
 			' Only the running version itself, less surrounding whitespace, counts as current.
-			If text.Trim() = apend Then
+			If text.Trim() = runningVersion Then
 				MsgBox("You are up-to-date!")
 				Main.Show()
 				Close()
 			Else
-				InfoLabel.Text = "Woah there. Looks like you're running (V" + apend + "). The newest version is (V" + text + ")."
+				InfoLabel.Text = "Woah there. Looks like you're running (V" + runningVersion + "). The newest version is (V" + text + ")."
 			End If
 		Catch ex As Exception
 			' Every exception lands here and returns control to Main.
@@ -32,7 +32,7 @@ Public Class UpdateWindows
 	''' <summary>
 	''' Runs during Load, so an up-to-date or failed check closes the dialog before it is shown.
 	''' </summary>
-	Private Sub Update_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+	Private Sub UpdateWindows_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 		Call CheckForUpdates()
 	End Sub
 
@@ -41,7 +41,7 @@ Public Class UpdateWindows
 		Close()
 	End Sub
 
-	Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles UpdateSymbol.Click
+	Private Sub UpdateSymbol_Click(sender As System.Object, e As System.EventArgs) Handles UpdateSymbol.Click
 
 	End Sub
 
