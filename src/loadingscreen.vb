@@ -3,7 +3,7 @@ Public Class loadingscreen
         ''' <summary>
         ''' One shared overlay, hidden rather than closed, so later calls can show it again.
         ''' </summary>
-        Public Shared Property test As Form = New Form
+        Public Shared Property overlay As Form = New Form
         Public Shared Property isDimEnabled As Boolean = False
 
     End Class
@@ -13,24 +13,24 @@ Public Class loadingscreen
         ElseIf GlobalVariables.isDimEnabled = True Then
             ' Half the width difference between outer and client area; e.g. Width 816 and client
             ' width 800 give 8.
-            Dim titleBarHeight As Double = (thememakermain.Width - thememakermain.ClientSize.Width) / 2
+            Dim borderWidth As Double = (thememakermain.Width - thememakermain.ClientSize.Width) / 2
             thememakermain.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
-            GlobalVariables.test.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-            GlobalVariables.test.Size = thememakermain.Size
-            GlobalVariables.test.Width = thememakermain.ClientSize.Width
-            GlobalVariables.test.Height = CInt(GlobalVariables.test.Height - titleBarHeight)
-            GlobalVariables.test.ShowInTaskbar = False
-            GlobalVariables.test.BackColor = Color.Black
-            GlobalVariables.test.Opacity = 0.45
+            GlobalVariables.overlay.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+            GlobalVariables.overlay.Size = thememakermain.Size
+            GlobalVariables.overlay.Width = thememakermain.ClientSize.Width
+            GlobalVariables.overlay.Height = CInt(GlobalVariables.overlay.Height - borderWidth)
+            GlobalVariables.overlay.ShowInTaskbar = False
+            GlobalVariables.overlay.BackColor = Color.Black
+            GlobalVariables.overlay.Opacity = 0.45
 
 
             ' Location is set after Show, since a form not yet shown may be placed by its start
             ' position instead.
-            GlobalVariables.test.Show()
-            GlobalVariables.test.Location = thememakermain.Location
-            GlobalVariables.test.Location = New Point(CInt(GlobalVariables.test.Location.X + titleBarHeight + 2), GlobalVariables.test.Location.Y)
+            GlobalVariables.overlay.Show()
+            GlobalVariables.overlay.Location = thememakermain.Location
+            GlobalVariables.overlay.Location = New Point(CInt(GlobalVariables.overlay.Location.X + borderWidth + 2), GlobalVariables.overlay.Location.Y)
             thememakermain.ShowInTaskbar = False
-            GlobalVariables.test.BringToFront()
+            GlobalVariables.overlay.BringToFront()
         End If
 
     End Sub
@@ -39,7 +39,7 @@ Public Class loadingscreen
             Exit Sub
         ElseIf GlobalVariables.isDimEnabled = True Then
             thememakermain.Refresh()
-            GlobalVariables.test.Hide()
+            GlobalVariables.overlay.Hide()
 
             thememakermain.ShowInTaskbar = True
             thememakermain.BringToFront()

@@ -87,7 +87,7 @@ Public Class JobTests
                 Dim maker = My.Forms.thememakermain
                 maker.Show()
                 maker.Build.PerformClick()
-                Dim overlay = loadingscreen.GlobalVariables.test
+                Dim overlay = loadingscreen.GlobalVariables.overlay
                 Assert.True(overlay.Visible)
                 Assert.Equal(maker.ClientSize.Width, overlay.Width)
                 Assert.True(My.Forms.loadingscreen.TopMost)
